@@ -1,0 +1,57 @@
+Partial Class Form4
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Lbl_UNIT4_Con As System.Windows.Forms.Label
+    Friend WithEvents munit5 As System.Windows.Forms.GroupBox
+    Friend WithEvents Lbl_mUNIT_5_W_cop As System.Windows.Forms.Label
+    Friend WithEvents hsb_unit5_w_cop As System.Windows.Forms.HScrollBar
+    Friend WithEvents munit5_pic As System.Windows.Forms.PictureBox
+    Friend WithEvents Lbl_mUNIT_5_WAARDE As System.Windows.Forms.Label
+    Friend WithEvents hsb_unit5_w As System.Windows.Forms.HScrollBar
+    Friend WithEvents Cbo_unit5 As System.Windows.Forms.ComboBox
+    Friend WithEvents munit4 As System.Windows.Forms.GroupBox
+    Friend WithEvents hsb_unit4_w_cop As System.Windows.Forms.HScrollBar
+    Friend WithEvents Lbl_mUNIT_4_W_cop As System.Windows.Forms.Label
+    Friend WithEvents munit4_pic As System.Windows.Forms.PictureBox
+    Friend WithEvents Lbl_mUNIT_4_WAARDE As System.Windows.Forms.Label
+    Friend WithEvents hsb_unit4_w As System.Windows.Forms.HScrollBar
+    Friend WithEvents Cbo_unit4 As System.Windows.Forms.ComboBox
+    Friend WithEvents munit3 As System.Windows.Forms.GroupBox
+    Friend WithEvents Lbl_mUNIT_3_W_cop As System.Windows.Forms.Label
+    Friend WithEvents hsb_unit3_w_cop As System.Windows.Forms.HScrollBar
+    Friend WithEvents munit3_pic As System.Windows.Forms.PictureBox
+    Friend WithEvents Lbl_mUNIT_3_WAARDE As System.Windows.Forms.Label
+    Friend WithEvents hsb_unit3_w As System.Windows.Forms.HScrollBar
+    Friend WithEvents Cbo_unit3 As System.Windows.Forms.ComboBox
+    Friend WithEvents mpomp As System.Windows.Forms.PictureBox
+    Friend WithEvents mwarmtewiel As System.Windows.Forms.PictureBox
+    Friend WithEvents mverwarmen As System.Windows.Forms.PictureBox
+    Friend WithEvents mkoelen As System.Windows.Forms.PictureBox
+    Friend WithEvents mbevochtigen As System.Windows.Forms.PictureBox
+    Friend WithEvents sellero_a As System.Windows.Forms.PictureBox
+    Friend WithEvents mcondens_a As System.Windows.Forms.PictureBox
+    Friend WithEvents mcondens_b As System.Windows.Forms.PictureBox
+    Friend WithEvents mcondens_c As System.Windows.Forms.PictureBox
+    Friend WithEvents pbx_sellero As System.Windows.Forms.PictureBox
+    Friend WithEvents pbx_k_wtw As System.Windows.Forms.PictureBox
+    Friend WithEvents warmtepomp As System.Windows.Forms.PictureBox
+    Friend WithEvents mventilator As System.Windows.Forms.PictureBox
+    Friend WithEvents FontDialog1 As System.Windows.Forms.FontDialog
+    Friend WithEvents Timer2 As System.Windows.Forms.Timer
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents mleeg As System.Windows.Forms.PictureBox
+    Friend WithEvents PrintDocument1 As System.Drawing.Printing.PrintDocument
+    Friend WithEvents twincoil As System.Windows.Forms.PictureBox
+    Friend WithEvents sellero As System.Windows.Forms.PictureBox
+    Friend WithEvents kruisstroomwisselaar As System.Windows.Forms.PictureBox
+    Friend WithEvents warmtewiel As System.Windows.Forms.PictureBox
+    Friend WithEvents Enthalpierendement As System.Windows.Forms.Label
+    Friend WithEvents Vochtrendement As System.Windows.Forms.Label
+    Friend WithEvents temperatuurrendement As System.Windows.Forms.Label
+    Friend WithEvents warmtepomp_3 As System.Windows.Forms.PictureBox
+    Friend WithEvents Info As System.Windows.Forms.Button
+    Friend WithEvents warmtewinst_voelbaar As System.Windows.Forms.Label
+    Friend WithEvents evmelor As System.Windows.Forms.PictureBox
+    Friend WithEvents warmtewinst_totaal As System.Windows.Forms.Label
+    Friend WithEvents warmtewinst_latent As System.Windows.Forms.Label
+End Class

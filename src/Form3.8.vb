@@ -1,10 +1,6 @@
 Partial Public Class Form3
     Inherits System.Windows.Forms.Form
 
-    '------------------------------------------------
-    '  we need these procedures to make a printout
-    Private Declare Function BitBlt Lib "gdi32.dll" (ByVal hdcDest As IntPtr, ByVal nXDest As Integer, ByVal nYDest As Integer, ByVal nWidth As Integer, ByVal nHeight As Integer, ByVal hdcSrc As IntPtr, ByVal nXSrc As Integer, ByVal nYSrc As Integer, ByVal dwRop As Integer) As Long
-    '-------------------------------------
 
     Public Sub teken_alles()
         '' in Form3 wordt alles getekend

@@ -118,7 +118,7 @@ Partial Public Class Form4
         lbl_klep_servo.Text = (100 - hsb_kleppen.Value) & "%"
         lbl_wtw_waarde.Text = wtw_rendement
         Lbl_UNIT6a_T.Text = hsb_unit6_t.Value / 10 & " 'C"
-        Lbl_UNIT6a_rv.Text = hsb_unit6_rv.Value / 10 & " 'C"
+        Lbl_UNIT6a_rv.Text = Math.Round(obj_munit6a.rel_vocht, 2) * 100 & " %"
         qm_toev = hsb_flow.Value / 10
         fra_qm_toev.Text = qm_toev & " kg /s"
         ' Supply is hsb_flow/10 kg/s, and hsb_kleppen is the recirculated share in percent, so

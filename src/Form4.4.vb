@@ -38,7 +38,7 @@ Partial Public Class Form4
                     hsb_unit4_w.Dock = DockStyle.Bottom
                     hsb_unit4_w_cop.Visible = False
 
-                    Lbl_mUNIT_4_WAARDE.Left = munit3_pic.Left
+                    Lbl_mUNIT_4_WAARDE.Left = munit4_pic.Left
                     fra_unit4_kw.Visible = False
 
                 Case 1
@@ -62,7 +62,7 @@ Partial Public Class Form4
                     hsb_unit4_w.Dock = DockStyle.Bottom
                     hsb_unit4_w_cop.Visible = False
 
-                    Lbl_mUNIT_4_WAARDE.Left = munit3_pic.Left
+                    Lbl_mUNIT_4_WAARDE.Left = munit4_pic.Left
                     fra_unit4_kw.Visible = False
                 Case 2, 3
 
@@ -85,7 +85,7 @@ Partial Public Class Form4
                     hsb_unit4_w.Dock = DockStyle.Bottom
                     hsb_unit4_w_cop.Visible = False
 
-                    Lbl_mUNIT_4_WAARDE.Left = munit3_pic.Left
+                    Lbl_mUNIT_4_WAARDE.Left = munit4_pic.Left
                     fra_unit4_kw.Visible = False
                 Case 4
                     .status = "ventilator"
@@ -109,7 +109,7 @@ Partial Public Class Form4
                     hsb_unit4_w.Dock = DockStyle.Bottom
                     hsb_unit4_w_cop.Visible = False
 
-                    Lbl_mUNIT_4_WAARDE.Left = munit3_pic.Left
+                    Lbl_mUNIT_4_WAARDE.Left = munit4_pic.Left
                     fra_unit4_kw.Visible = False
                 Case 5
                     .status = "warmtepomp"
@@ -157,7 +157,7 @@ Partial Public Class Form4
 
                     Lbl_mUNIT_4_W_cop.Visible = False
                     munit4_pic.Width = 32
-                    Lbl_mUNIT_4_WAARDE.Left = munit3_pic.Left
+                    Lbl_mUNIT_4_WAARDE.Left = munit4_pic.Left
                     fra_unit4_kw.Visible = False
 
                     With hsb_unit4_w

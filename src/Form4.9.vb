@@ -394,7 +394,7 @@ Partial Public Class Form4
         End If
         'Teken image condens
         'Unit3
-        If obj_munit3a.rel_vocht >= 0.99 Or obj_munit3b.rel_vocht >= 0.99 And Not (Cbo_wtw_k.SelectedIndex = 8) Then
+        If (obj_munit3a.rel_vocht >= 0.99 Or obj_munit3b.rel_vocht >= 0.99) And Not (Cbo_wtw_k.SelectedIndex = 8) Then
 
             pbx_munit3_c.Visible = True
 

@@ -93,6 +93,13 @@ Module Ui
         onScroll.Invoke(bar, New Object() {New ScrollEventArgs(ScrollEventType.EndScroll, value)})
     End Sub
 
+    ''' <summary>Stops a form's timer and lets it tick once, now.</summary>
+    Sub Tick(timer As System.Windows.Forms.Timer)
+        timer.Stop()
+        Dim onTick = GetType(System.Windows.Forms.Timer).GetMethod("OnTick", BindingFlags.Instance Or BindingFlags.NonPublic)
+        onTick.Invoke(timer, New Object() {EventArgs.Empty})
+    End Sub
+
     ''' <summary>What the screen shows over a control, as a user sees it.</summary>
     Function Capture(c As Control) As Bitmap
         Dim r = c.RectangleToScreen(c.ClientRectangle)
@@ -111,5 +118,40 @@ Module Ui
             Next
         Next
         Return n
+    End Function
+End Module
+
+''' <summary>The main window as the program opens it, with one of its File menu's windows.</summary>
+Module Windows
+    Sub WithChild(Of T As Form)(pick As Func(Of MDIParent1, ToolStripMenuItem), body As Action(Of T))
+        Ui.Run(Sub()
+                   Using main As New MDIParent1
+                       main.Show()
+                       pick(main).PerformClick()
+                       Dim child = main.MdiChildren.OfType(Of T)().Single()
+                       child.WindowState = FormWindowState.Maximized
+                       Ui.Pump(0.3)
+                       body(child)
+                   End Using
+               End Sub)
+    End Sub
+
+    ''' <summary>Clicks a print-screen button and returns the pages it printed.</summary>
+    Function PrintedPages(doc As Printing.PrintDocument, button As Button) As Printing.PreviewPageInfo()
+        Dim preview As New Printing.PreviewPrintController()
+        doc.PrintController = preview
+        button.PerformClick()
+        Return preview.GetPreviewPageInfo()
+    End Function
+
+    Function IsBlank(image As Image) As Boolean
+        Dim page As New Bitmap(image)
+        Dim first = page.GetPixel(0, 0)
+        For x = 0 To page.Width - 1 Step 3
+            For y = 0 To page.Height - 1 Step 3
+                If page.GetPixel(x, y) <> first Then Return False
+            Next
+        Next
+        Return True
     End Function
 End Module

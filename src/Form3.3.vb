@@ -51,7 +51,7 @@ Partial Public Class Form3
                 'benodigd voor koeltoren berekening
                 obj_buiten.dauwpunt = dp
                 dauwpunt_aanvoerlucht = dp
-                obj_unit1.temp = obj_unit1.temp
+                obj_unit1.temp = obj_buiten.temp
                 obj_unit1.abs_vocht = obj_buiten.abs_vocht + obj_unit1.waarde
                 obj_unit1.ntb = 0
                 '---------- 10
@@ -319,7 +319,7 @@ Partial Public Class Form3
                 End With
                 obj_unit1.dauwpunt = dp
                 dauwpunt_aanvoerlucht = dp
-                obj_unit2.temp = obj_unit2.temp
+                obj_unit2.temp = obj_unit1.temp
                 obj_unit2.abs_vocht = obj_unit1.abs_vocht + obj_unit2.waarde
                 obj_unit2.ntb = 0
                 '---------- 10

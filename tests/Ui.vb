@@ -125,6 +125,7 @@ End Module
 Module Windows
     Sub WithChild(Of T As Form)(pick As Func(Of MDIParent1, ToolStripMenuItem), body As Action(Of T))
         Ui.Run(Sub()
+                   obj_buiten = New cls_buiten
                    Using main As New MDIParent1
                        main.Show()
                        pick(main).PerformClick()

@@ -50,6 +50,12 @@ Public Class werkblad
         DataGridView1.Columns(21).Width = 55
         DataGridView1.Columns(22).Width = 55
 
+        ' The column captions of the chosen language, in the same order.
+        Dim koppen() As String = {str_n, str_commentaar, str_Droge_Bol, str_Natte_Bol, str_vocht, str_Abs_V, str_delta_A, str_Enthalpie, str_delta_E, str_Voelbaar_Lucht, str_delta_L, str_Voelbaar_Water, str_delta_W, str_Latent_Waterdamp, str_delta_WD, str_Dauwpunt, str_Dampspan, str_Soort_Mas, str_Soort_Vol, str_Info, str_druk, str_X_pos, str_Y_pos}
+        For x As Integer = 0 To 22
+            DataGridView1.Columns(x).HeaderText = koppen(x)
+        Next
+
         ' All 101 rows get an instance so the grid and the calculations never meet an empty slot.
         For x As Integer = 0 To 100
             tabellen(x) = New Cls_tabel

@@ -69,10 +69,7 @@ Public Class Form3Tests
     <Fact>
     Sub Print_screen_prints_the_window_on_one_landscape_page()
         WithForm3(Sub(f)
-                      Dim pages = Windows.PrintedPages(f.PrintDocument1, f.Print_screen)
-                      Assert.Single(pages)
-                      Assert.True(f.PrintDocument1.DefaultPageSettings.Landscape)
-                      Assert.False(Windows.IsBlank(pages(0).Image))
+                      Windows.AssertPrintsOnePage(f.PrintDocument1, f.Print_screen)
                   End Sub)
     End Sub
 End Class

@@ -106,10 +106,7 @@ Public Class Form4Tests
     <Fact>
     Sub Print_screen_prints_the_window_on_one_landscape_page()
         WithForm4(Sub(f)
-                      Dim pages = Windows.PrintedPages(f.PrintDocument1, f.Btn_print_screen)
-                      Assert.Single(pages)
-                      Assert.True(f.PrintDocument1.DefaultPageSettings.Landscape)
-                      Assert.False(Windows.IsBlank(pages(0).Image))
+                      Windows.AssertPrintsOnePage(f.PrintDocument1, f.Btn_print_screen)
                   End Sub)
     End Sub
 End Class

@@ -2,10 +2,11 @@
 Public Class MainWindowTests
 
     <Fact>
-    Sub Start_picks_German_and_opens_the_main_window_with_worksheet_and_chart()
+    Sub Start_picks_German_and_opens_the_main_window_with_worksheet_and_chart_in_German()
         Ui.Run(Sub()
                    Dim caption As String = Nothing
                    Dim children As New List(Of String)
+                   Dim headers As String() = Nothing
                    Ui.Later(Sub()
                                 myform1.ComboBox1.SelectedIndex = 2
                                 Ui.Later(Sub()
@@ -13,6 +14,7 @@ Public Class MainWindowTests
                                              For Each child In App.Forms.MDIParent1.MdiChildren
                                                  If child.Visible Then children.Add(child.Name)
                                              Next
+                                             headers = App.Forms.werkblad.DataGridView1.Columns.Cast(Of DataGridViewColumn)().Select(Function(c) c.HeaderText).Take(5).ToArray()
                                              App.Forms.MDIParent1.Close()
                                          End Sub, Function() App.Forms.MDIParent1.Visible)
                                 myform1.Button_ok.PerformClick()
@@ -23,7 +25,7 @@ Public Class MainWindowTests
 
                    Assert.Equal("Mollier Demo 4.70", caption)
                    Assert.Equal({"grafiek", "werkblad"}, children.OrderBy(Function(n) n).ToArray())
-                   Assert.Equal("Trock", str_Droge_Bol)
+                   Assert.Equal({"n", "Kommentar", "Trock", "Nass", "Feucht"}, headers)
                    Assert.Equal("Kühlen", str_koel)
                    Assert.Equal(" kg Luft/h", str_koelg_h)
                    taal = 1

@@ -76,6 +76,17 @@ Module Ui
         Later(Sub() Click(Window(title), button), Function() Window(title) IsNot Nothing)
     End Sub
 
+    ''' <summary>Types path into the file dialog with this caption and clicks its button.</summary>
+    Sub AnswerFile(title As String, button As String, path As String)
+        Later(Sub()
+                  Dim dialog = Window(title)
+                  For Each c As Control In dialog.Controls
+                      If c.GetType() Is GetType(ComboBox) AndAlso Not c.Text.StartsWith("Text files") Then c.Text = path
+                  Next
+                  Click(dialog, button)
+              End Sub, Function() Window(title) IsNot Nothing)
+    End Sub
+
     Sub Click(parent As Control, text As String)
         For Each c As Control In parent.Controls
             If TypeOf c Is Button AndAlso c.Text.Replace("&", "") = text Then
@@ -137,22 +148,22 @@ Module Windows
                End Sub)
     End Sub
 
-    ''' <summary>Clicks a print-screen button and returns the pages it printed.</summary>
-    Function PrintedPages(doc As Printing.PrintDocument, button As Button) As Printing.PreviewPageInfo()
+    ''' <summary>Clicks a print-screen button: one landscape page that shows the window.</summary>
+    Sub AssertPrintsOnePage(doc As Printing.PrintDocument, button As Button)
         Dim preview As New Printing.PreviewPrintController()
         doc.PrintController = preview
         button.PerformClick()
-        Return preview.GetPreviewPageInfo()
-    End Function
-
-    Function IsBlank(image As Image) As Boolean
-        Dim page As New Bitmap(image)
+        Dim pages = preview.GetPreviewPageInfo()
+        Assert.Single(pages)
+        Assert.True(doc.DefaultPageSettings.Landscape)
+        Dim page As New Bitmap(pages(0).Image)
         Dim first = page.GetPixel(0, 0)
+        Dim blank = True
         For x = 0 To page.Width - 1 Step 3
             For y = 0 To page.Height - 1 Step 3
-                If page.GetPixel(x, y) <> first Then Return False
+                If page.GetPixel(x, y) <> first Then blank = False
             Next
         Next
-        Return True
-    End Function
+        Assert.False(blank)
+    End Sub
 End Module

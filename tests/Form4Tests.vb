@@ -73,7 +73,7 @@ Public Class Form4Tests
     End Sub
 
     <Fact>
-    Sub Units_3_to_5_heat_their_inlet_air_by_their_value()
+    Sub Units_3_to_5_heat_their_inlet_air_and_show_their_condensate()
         WithForm4(Sub(f)
                       f.Cbo_unit3.SelectedIndex = 5
                       f.Cbo_unit3.SelectedIndex = 1
@@ -85,6 +85,12 @@ Public Class Form4Tests
                       Ui.Tick(f.Timer1)
                       Assert.Equal(Math.Round(f.obj_munit2b.temp + 2, 1) & " 'C", f.Lbl_UNIT3_T.Text)
                       Assert.Equal(Math.Round(f.obj_munit2b.temp + 5, 1) & " 'C", f.Lbl_UNIT4_T.Text)
+                      For Each type In {8, 0}
+                          f.Cbo_wtw_k.SelectedIndex = type
+                          f.obj_munit3a.rel_vocht = 1
+                          Ui.Tick(f.Timer2)
+                          Assert.Equal(type <> 8, f.pbx_munit3_c.Visible)
+                      Next
                   End Sub)
     End Sub
 

@@ -157,13 +157,7 @@ Module Windows
         Assert.Single(pages)
         Assert.True(doc.DefaultPageSettings.Landscape)
         Dim page As New Bitmap(pages(0).Image)
-        Dim first = page.GetPixel(0, 0)
-        Dim blank = True
-        For x = 0 To page.Width - 1 Step 3
-            For y = 0 To page.Height - 1 Step 3
-                If page.GetPixel(x, y) <> first Then blank = False
-            Next
-        Next
-        Assert.False(blank)
+        Dim samples = ((page.Width + 1) \ 2) * ((page.Height + 1) \ 2)
+        Assert.True(Ui.CountColour(page, page.GetPixel(0, 0)) < samples, "the page is blank")
     End Sub
 End Module

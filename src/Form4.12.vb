@@ -28,7 +28,7 @@ Partial Public Class Form4
 
     ''' <summary>
     ''' Room air (munit6a): temperature in tenths of a degree, humidity in percent, recalculated as
-    ''' in Form4_Load and shown in Timer1's formats.
+    ''' in Form4_Load. Timer1 shows it on its next tick.
     ''' </summary>
     Private Sub hsb_unit6_Scroll(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles hsb_unit6_t.Scroll, hsb_unit6_rv.Scroll
         obj_munit6a.temp = hsb_unit6_t.Value / 10
@@ -36,10 +36,6 @@ Partial Public Class Form4
         obj_munit6a.abs_vocht = 0
         obj_munit6a.ntb = 0
         obj_munit6a.berekening(obj_munit6a.luchtdruk, obj_munit6a.temp, obj_munit6a.rel_vocht, obj_munit6a.abs_vocht, obj_munit6a.ntb, obj_munit6a.enthalpie)
-        Lbl_UNIT6a_T.Text = Math.Round(obj_munit6a.temp, 1) & " 'C"
-        Lbl_UNIT6a_rv.Text = Math.Round(obj_munit6a.rel_vocht, 2) * 100 & " %"
-        Lbl_UNIT6a_abs.Text = Math.Round(obj_munit6a.abs_vocht, 1) & " g/kg"
-        Lbl_UNIT6a_ekj.Text = Math.Round(obj_munit6a.enthalpie, 2) & " kJ"
     End Sub
 
     ''' <summary>

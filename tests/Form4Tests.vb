@@ -43,6 +43,7 @@ Public Class Form4Tests
     Sub Room_sliders_recalculate_the_room_air()
         WithForm4(Sub(f)
                       Ui.Scroll(f.hsb_unit6_t, 210)
+                      Ui.Pump(0.7)
                       Assert.Equal({"21 'C", "50 %", "7.7 g/kg", "40.57 kJ"},
                                    {f.Lbl_UNIT6a_T.Text, f.Lbl_UNIT6a_rv.Text, f.Lbl_UNIT6a_abs.Text, f.Lbl_UNIT6a_ekj.Text})
                       Ui.Scroll(f.hsb_unit6_t, 220)

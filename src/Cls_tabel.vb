@@ -240,6 +240,7 @@ Public Class Cls_tabel
                 tn = temp
             End If
         End If
+        nbt = tn
 
         ' rv must be above zero here. At zero the logarithm is negative infinity.
         lnpd = Math.Log(gs * 10 * 0.02953 * rv) 'berekening van lnpd

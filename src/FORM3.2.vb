@@ -115,12 +115,13 @@ Partial Public Class Form3
                 obj_unit1.status = "koelen"         'voor deze statussen blijven dezelfde spullen gelden
                 unit1_pic.Image = koelen.Image    'namelijk onderstaande voor elke soort verandert het
                 HScrollBar1.Enabled = True      'wat wel verschilt
+                hsb_varunit1.Visible = False
                 ' The range -40..0 in tenths gives a cooling value of -4.0..0 °C. The default -10
                 ' gives -1.0 °C.
                 HScrollBar1.Minimum = -40
                 HScrollBar1.Maximum = 0
                 HScrollBar1.SmallChange = 10
-                HScrollBar1.LargeChange = 10
+                HScrollBar1.LargeChange = 1
                 HScrollBar1.Value = -10
                 obj_unit1.waarde = (HScrollBar1.Value / 10)
                 Lbl_UNIT_1_WAARDE.Text = obj_unit1.waarde & " 'C"
@@ -135,7 +136,7 @@ Partial Public Class Form3
                 HScrollBar1.Minimum = 0
                 HScrollBar1.Maximum = 70
                 HScrollBar1.SmallChange = 10
-                HScrollBar1.LargeChange = 10
+                HScrollBar1.LargeChange = 1
                 HScrollBar1.Value = 20
                 obj_unit1.waarde = (HScrollBar1.Value / 10)
                 Lbl_UNIT_1_WAARDE.Text = obj_unit1.waarde & " 'C"
@@ -150,7 +151,7 @@ Partial Public Class Form3
                 HScrollBar1.Minimum = 0
                 HScrollBar1.Maximum = 50
                 HScrollBar1.SmallChange = 10
-                HScrollBar1.LargeChange = 10
+                HScrollBar1.LargeChange = 1
                 HScrollBar1.Value = 50
                 obj_unit1.waarde = (HScrollBar1.Value / 10)
                 Lbl_UNIT_1_WAARDE.Text = obj_unit1.waarde & " g/kg"
@@ -165,7 +166,7 @@ Partial Public Class Form3
                 HScrollBar1.Minimum = 0
                 HScrollBar1.Maximum = 20
                 HScrollBar1.SmallChange = 10
-                HScrollBar1.LargeChange = 10
+                HScrollBar1.LargeChange = 1
                 HScrollBar1.Value = 10
                 obj_unit1.waarde = (HScrollBar1.Value / 10)
                 Lbl_UNIT_1_WAARDE.Text = obj_unit1.waarde & " g/kg"
@@ -180,7 +181,7 @@ Partial Public Class Form3
                 HScrollBar1.Minimum = 0
                 HScrollBar1.Maximum = 2000
                 HScrollBar1.SmallChange = 1
-                HScrollBar1.LargeChange = 10
+                HScrollBar1.LargeChange = 1
                 HScrollBar1.Value = 50
                 ' The default 50 gives a waarde of 5.0, shown as 5.0 * 100 = 500 Pa.
                 obj_unit1.waarde = (HScrollBar1.Value / 10)

@@ -173,7 +173,7 @@ Partial Public Class Form3
                 HScrollBar2.Minimum = -40
                 HScrollBar2.Maximum = 0
                 HScrollBar2.SmallChange = 10
-                HScrollBar2.LargeChange = 10
+                HScrollBar2.LargeChange = 1
                 ' Value is assigned after Minimum and Maximum, because a ScrollBar throws when
                 ' Value lies outside its range.
                 HScrollBar2.Value = -10
@@ -187,7 +187,7 @@ Partial Public Class Form3
                 HScrollBar2.Minimum = 0
                 HScrollBar2.Maximum = 70
                 HScrollBar2.SmallChange = 10
-                HScrollBar2.LargeChange = 10
+                HScrollBar2.LargeChange = 1
                 HScrollBar2.Value = 20
                 obj_unit2.waarde = HScrollBar2.Value / 10
                 Lbl_UNIT_2_WAARDE.Text = obj_unit2.waarde & " 'C"
@@ -199,7 +199,7 @@ Partial Public Class Form3
                 HScrollBar2.Minimum = 0
                 HScrollBar2.Maximum = 50
                 HScrollBar2.SmallChange = 10
-                HScrollBar2.LargeChange = 10
+                HScrollBar2.LargeChange = 1
                 HScrollBar2.Value = 10
                 obj_unit2.waarde = HScrollBar2.Value / 10
                 Lbl_UNIT_2_WAARDE.Text = obj_unit2.waarde & " g/kg"
@@ -211,7 +211,7 @@ Partial Public Class Form3
                 HScrollBar2.Minimum = 0
                 HScrollBar2.Maximum = 20
                 HScrollBar2.SmallChange = 10
-                HScrollBar2.LargeChange = 10
+                HScrollBar2.LargeChange = 1
                 ' The default here equals the maximum, 2.0 g/kg.
                 HScrollBar2.Value = 20
                 obj_unit2.waarde = HScrollBar2.Value / 10
@@ -225,7 +225,7 @@ Partial Public Class Form3
                 HScrollBar2.Maximum = 2000
                 HScrollBar2.Value = 50
                 HScrollBar2.SmallChange = 1
-                HScrollBar2.LargeChange = 10
+                HScrollBar2.LargeChange = 1
                 obj_unit2.waarde = HScrollBar2.Value / 10
                 ' 1 mBar is 100 Pa, so waarde is multiplied by 100 for the label.
                 Lbl_UNIT_2_WAARDE.Text = (obj_unit2.waarde * 100) & " Pa"

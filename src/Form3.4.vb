@@ -13,7 +13,7 @@ Partial Public Class Form3
                 HScrollBar3.Minimum = -40
                 HScrollBar3.Maximum = 0
                 HScrollBar3.SmallChange = 10
-                HScrollBar3.LargeChange = 10
+                HScrollBar3.LargeChange = 1
                 HScrollBar3.Value = -10
                 ' The range −40..0 maps to −4.0..0 'C, with −1.0 'C as the default.
                 obj_unit3.waarde = HScrollBar3.Value / 10
@@ -27,7 +27,7 @@ Partial Public Class Form3
                 HScrollBar3.Maximum = 40
                 HScrollBar3.Value = 20
                 HScrollBar3.SmallChange = 10
-                HScrollBar3.LargeChange = 10
+                HScrollBar3.LargeChange = 1
                 HScrollBar3.Value = 20
                 ' The range 0..40 maps to 0..4.0 'C, with 2.0 'C as the default.
                 obj_unit3.waarde = HScrollBar3.Value / 10
@@ -40,7 +40,7 @@ Partial Public Class Form3
                 HScrollBar3.Minimum = 0
                 HScrollBar3.Maximum = 50
                 HScrollBar3.SmallChange = 10
-                HScrollBar3.LargeChange = 10
+                HScrollBar3.LargeChange = 1
                 HScrollBar3.Value = 10
                 ' The range 0..50 maps to 0..5.0 g/kg of steam.
                 obj_unit3.waarde = HScrollBar3.Value / 10
@@ -53,7 +53,7 @@ Partial Public Class Form3
                 HScrollBar3.Minimum = 0
                 HScrollBar3.Maximum = 20
                 HScrollBar3.SmallChange = 10
-                HScrollBar3.LargeChange = 10
+                HScrollBar3.LargeChange = 1
                 HScrollBar3.Value = 10
                 ' The range 0..20 maps to 0..2.0 g/kg of water.
                 obj_unit3.waarde = HScrollBar3.Value / 10
@@ -66,7 +66,7 @@ Partial Public Class Form3
                 HScrollBar3.Minimum = 0
                 HScrollBar3.Maximum = 2000
                 HScrollBar3.SmallChange = 1
-                HScrollBar3.LargeChange = 10
+                HScrollBar3.LargeChange = 1
                 HScrollBar3.Value = 50
                 ' The range 0..2000 maps to 0..200 mBar, with a default of 5 mBar.
                 obj_unit3.waarde = HScrollBar3.Value / 10
@@ -273,7 +273,7 @@ Partial Public Class Form3
                 HScrollBar4.Minimum = -40
                 HScrollBar4.Maximum = 0
                 HScrollBar4.SmallChange = 10
-                HScrollBar4.LargeChange = 10
+                HScrollBar4.LargeChange = 1
                 HScrollBar4.Value = -10
                 obj_unit4.waarde = HScrollBar4.Value / 10
                 Lbl_UNIT_4_WAARDE.Text = (obj_unit4.waarde) & " 'C"
@@ -285,7 +285,7 @@ Partial Public Class Form3
                 HScrollBar4.Minimum = 0
                 HScrollBar4.Maximum = 40
                 HScrollBar4.SmallChange = 10
-                HScrollBar4.LargeChange = 10
+                HScrollBar4.LargeChange = 1
                 HScrollBar4.Value = 20
                 obj_unit4.waarde = HScrollBar4.Value / 10
                 Lbl_UNIT_4_WAARDE.Text = (obj_unit4.waarde) & " 'C"
@@ -297,7 +297,7 @@ Partial Public Class Form3
                 HScrollBar4.Minimum = 0
                 HScrollBar4.Maximum = 50
                 HScrollBar4.SmallChange = 10
-                HScrollBar4.LargeChange = 10
+                HScrollBar4.LargeChange = 1
                 HScrollBar4.Value = 10
                 obj_unit4.waarde = HScrollBar4.Value / 10
                 Lbl_UNIT_4_WAARDE.Text = (HScrollBar4.Value / 10) & " g/kg"
@@ -321,7 +321,7 @@ Partial Public Class Form3
                 HScrollBar4.Minimum = 0
                 HScrollBar4.Maximum = 2000
                 HScrollBar4.SmallChange = 1
-                HScrollBar4.LargeChange = 10
+                HScrollBar4.LargeChange = 1
                 HScrollBar4.Value = 50
                 obj_unit4.waarde = HScrollBar4.Value / 10
                 ' Equals Value·10, the same Pa figure the scroll handler shows.

@@ -499,6 +499,7 @@ Partial Public Class Form3
         ' The Graphics object is released after each line, and what it drew stays only until the
         ' next repaint.
         myGraphic.Dispose()
+        pn.Dispose()
 
     End Sub
 

@@ -22,6 +22,7 @@ Partial Public Class Form3
         Dim myGraphics As Graphics = teken_frame.CreateGraphics()
         myGraphics.DrawLine(pen_pijl, x1, y1, x2, y2)
         myGraphics.Dispose()
+        pen_pijl.Dispose()
     End Sub
     Sub teken_pijl_cyan(ByVal teken_frame, ByVal breedte, ByVal x1, ByVal y1, ByVal x2, ByVal y2)
 
@@ -31,6 +32,7 @@ Partial Public Class Form3
         Dim myGraphics As Graphics = teken_frame.CreateGraphics()
         myGraphics.DrawLine(pen_pijl, x1, y1, x2, y2)
         myGraphics.Dispose()
+        pen_pijl.Dispose()
 
     End Sub
     Sub teken_pijl_rood(ByVal teken_frame, ByVal breedte, ByVal x1, ByVal y1, ByVal x2, ByVal y2)
@@ -42,6 +44,7 @@ Partial Public Class Form3
         Dim myGraphics As Graphics = teken_frame.CreateGraphics()
         myGraphics.DrawLine(pen_pijl, x1, y1, x2, y2)
         myGraphics.Dispose()
+        pen_pijl.Dispose()
     End Sub
 
 End Class

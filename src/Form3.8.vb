@@ -114,6 +114,7 @@ Partial Public Class Form3
         Dim s As Size = Me.Size
         ' The bitmap has the full form size, but BitBlt below copies only the client rectangle
         ' from the client origin. The rest of the bitmap is left as created.
+        If memoryImage IsNot Nothing Then memoryImage.Dispose()
         memoryImage = New Bitmap(s.Width, s.Height, myGraphics)
         Dim memoryGraphics As Graphics = Graphics.FromImage(memoryImage)
         Dim dc1 As IntPtr = myGraphics.GetHdc
@@ -123,6 +124,8 @@ Partial Public Class Form3
         ' the copy.
         myGraphics.ReleaseHdc(dc1)
         memoryGraphics.ReleaseHdc(dc2)
+        myGraphics.Dispose()
+        memoryGraphics.Dispose()
     End Sub
     '' ''BitBlt does the actual bit-block transfer in memory
     Private Sub PrintDocument1_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage

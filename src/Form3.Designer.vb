@@ -1105,6 +1105,7 @@ Partial Class Form3
         'hsb_b_rv
         '
         Me.hsb_b_rv.Dock = System.Windows.Forms.DockStyle.Top
+        Me.hsb_b_rv.LargeChange = 1
         Me.hsb_b_rv.Location = New System.Drawing.Point(3, 106)
         Me.hsb_b_rv.Maximum = 60
         Me.hsb_b_rv.Minimum = 50
@@ -1165,6 +1166,7 @@ Partial Class Form3
         'hsb_b_t
         '
         Me.hsb_b_t.Dock = System.Windows.Forms.DockStyle.Top
+        Me.hsb_b_t.LargeChange = 1
         Me.hsb_b_t.Location = New System.Drawing.Point(3, 44)
         Me.hsb_b_t.Maximum = 40
         Me.hsb_b_t.Name = "hsb_b_t"

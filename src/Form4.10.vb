@@ -220,6 +220,7 @@ Partial Public Class Form4
         t_frame = munits.CreateGraphics()
         t_frame.Clear(Color.White)
         t_frame.Dispose()
+        pen1.Dispose()
     End Sub
 
     ''' <summary>
@@ -232,6 +233,7 @@ Partial Public Class Form4
         t_frame = munits.CreateGraphics()
         t_frame.DrawLine(pen1, x1, y1, x2, y2)
         t_frame.Dispose()
+        pen1.Dispose()
     End Sub
 
     Public Sub teken_lijn_wit(ByVal x1, ByVal y1, ByVal x2, ByVal y2)
@@ -241,6 +243,7 @@ Partial Public Class Form4
         t_frame = munits.CreateGraphics()
         t_frame.DrawLine(pen1, x1, y1, x2, y2)
         t_frame.Dispose()
+        pen1.Dispose()
     End Sub
 
     Public Sub teken_lijn_blauw(ByVal x1, ByVal y1, ByVal x2, ByVal y2)
@@ -250,6 +253,7 @@ Partial Public Class Form4
         t_frame = munits.CreateGraphics()
         t_frame.DrawLine(pen1, x1, y1, x2, y2)
         t_frame.Dispose()
+        pen1.Dispose()
     End Sub
 
     Public Sub teken_lijn_rood(ByVal x1, ByVal y1, ByVal x2, ByVal y2)
@@ -259,6 +263,7 @@ Partial Public Class Form4
         t_frame = munits.CreateGraphics()
         t_frame.DrawLine(pen1, x1, y1, x2, y2)
         t_frame.Dispose()
+        pen1.Dispose()
     End Sub
 
     Public Sub teken_lijn_grijs(ByVal x1, ByVal y1, ByVal x2, ByVal y2)
@@ -268,6 +273,7 @@ Partial Public Class Form4
         t_frame = munits.CreateGraphics()
         t_frame.DrawLine(pen1, x1, y1, x2, y2)
         t_frame.Dispose()
+        pen1.Dispose()
     End Sub
 
     ''' <summary>
@@ -283,6 +289,7 @@ Partial Public Class Form4
         t_frame = teken_frame.CreateGraphics()
         t_frame.DrawLine(pen1, x1, y1, x2, y2)
         t_frame.Dispose()
+        pen1.Dispose()
     End Sub
 
     Public Sub teken_pijl_rood(ByVal teken_frame, ByVal x1, ByVal y1, ByVal x2, ByVal y2)
@@ -293,6 +300,7 @@ Partial Public Class Form4
         t_frame = teken_frame.CreateGraphics()
         t_frame.DrawLine(pen1, x1, y1, x2, y2)
         t_frame.Dispose()
+        pen1.Dispose()
     End Sub
 
     ''' <summary>
@@ -306,6 +314,7 @@ Partial Public Class Form4
         t_frame = teken_frame.CreateGraphics()
         t_frame.DrawRectangle(pen1, x1, y1, x2, y2)
         t_frame.Dispose()
+        pen1.Dispose()
     End Sub
 
     Public Sub teken_vierkant_zwart(ByVal teken_frame, ByVal x1, ByVal y1, ByVal x2, ByVal y2)
@@ -315,6 +324,7 @@ Partial Public Class Form4
         t_frame = teken_frame.CreateGraphics()
         t_frame.DrawRectangle(pen1, x1, y1, x2, y2)
         t_frame.Dispose()
+        pen1.Dispose()
     End Sub
 
     ''' <summary>
@@ -328,5 +338,6 @@ Partial Public Class Form4
         t_frame = teken_frame.CreateGraphics()
         t_frame.DrawEllipse(pen2, x1, y1, x2, y2)
         t_frame.Dispose()
+        pen2.Dispose()
     End Sub
 End Class

@@ -85,7 +85,7 @@ Partial Public Class Form4
         GroupBox3.Width = munits.Width / 30
         GroupBox5.Width = munits.Width / 30
         fra_unit1a.Width = munits.Width / 16
-        fra_unit1a.Width = munits.Width / 16
+        fra_unit1b.Width = munits.Width / 16
         fra_unit2a.Width = munits.Width / 16
         fra_unit2b.Width = munits.Width / 16
         munit3.Width = munits.Width / 11
@@ -177,6 +177,7 @@ Partial Public Class Form4
     Private Sub CaptureScreen()
         Dim myGraphics As Graphics = Me.CreateGraphics()
         Dim s As Size = Me.Size
+        If memoryImage IsNot Nothing Then memoryImage.Dispose()
         memoryImage = New Bitmap(s.Width, s.Height, myGraphics)
         Dim memoryGraphics As Graphics = Graphics.FromImage(memoryImage)
         Dim dc1 As IntPtr = myGraphics.GetHdc
@@ -185,6 +186,8 @@ Partial Public Class Form4
         ' Each GetHdc must be released before its Graphics object is used again.
         myGraphics.ReleaseHdc(dc1)
         memoryGraphics.ReleaseHdc(dc2)
+        myGraphics.Dispose()
+        memoryGraphics.Dispose()
     End Sub
 
     ''' <summary>

@@ -321,6 +321,7 @@ Partial Public Class Form4
         Select Case Cbo_unit3.SelectedIndex
             Case 0 'koelen
                 obj_munit3b.status = "koelen"
+                munit3_pic.Width = 32
                 munit3_pic.Left = 0.5 * munit3.Width - 0.5 * munit3_pic.Width
                 munit3_pic.Image = mkoelen.Image
                 hsb_unit3_w.Enabled = True
@@ -330,7 +331,7 @@ Partial Public Class Form4
                 hsb_unit3_w.Minimum = -40
                 hsb_unit3_w.Maximum = 0
                 hsb_unit3_w.SmallChange = 1
-                hsb_unit3_w.LargeChange = 10
+                hsb_unit3_w.LargeChange = 1
                 hsb_unit3_w.Value = -10
                 ' Scroll fires only on user moves, not on this programmatic Value change, so
                 ' waarde and the label must be updated here as well.
@@ -338,7 +339,6 @@ Partial Public Class Form4
                 Lbl_mUNIT_3_WAARDE.Text = obj_munit3b.waarde & " 'C"
                 Lbl_mUNIT_3_WAARDE.Left = munit3_pic.Left
                 Lbl_mUNIT_3_W_cop.Visible = False
-                munit3_pic.Width = 32
                 hsb_unit3_w.Dock = DockStyle.Bottom
                 hsb_unit3_w_cop.Visible = False
                 Lbl_mUNIT_3_WAARDE.Left = munit3_pic.Left
@@ -346,19 +346,19 @@ Partial Public Class Form4
 
             Case 1 ' verwarmen
                 obj_munit3b.status = "verwarmen"
+                munit3_pic.Width = 32
                 munit3_pic.Left = 0.5 * munit3.Width - 0.5 * munit3_pic.Width
                 munit3_pic.Image = mverwarmen.Image
                 hsb_unit3_w.Enabled = True
                 hsb_unit3_w.Minimum = 0
                 hsb_unit3_w.Maximum = 50
                 hsb_unit3_w.SmallChange = 1
-                hsb_unit3_w.LargeChange = 10
+                hsb_unit3_w.LargeChange = 1
                 hsb_unit3_w.Value = 20
                 obj_munit3b.waarde = hsb_unit3_w.Value / 10
                 Lbl_mUNIT_3_WAARDE.Text = obj_munit3b.waarde & " 'C"
                 Lbl_mUNIT_3_WAARDE.Left = munit3_pic.Left
                 Lbl_mUNIT_3_W_cop.Visible = False
-                munit3_pic.Width = 32
                 hsb_unit3_w.Dock = DockStyle.Bottom
                 hsb_unit3_w_cop.Visible = False
                 Lbl_mUNIT_3_WAARDE.Left = munit3_pic.Left
@@ -366,20 +366,20 @@ Partial Public Class Form4
 
             Case 2, 3 'bev stoom-water
                 obj_munit3b.status = "bevochtigen"
+                munit3_pic.Width = 32
                 munit3_pic.Left = 0.5 * munit3.Width - 0.5 * munit3_pic.Width
                 munit3_pic.Image = mbevochtigen.Image
                 hsb_unit3_w.Enabled = True
                 hsb_unit3_w.Minimum = 0
                 hsb_unit3_w.Maximum = 50
                 hsb_unit3_w.SmallChange = 1
-                hsb_unit3_w.LargeChange = 10
+                hsb_unit3_w.LargeChange = 1
                 hsb_unit3_w.Value = 1
                 ' Default 1 gives 0.1 g/kg, on a 0..5.0 g/kg range.
                 obj_munit3b.waarde = hsb_unit3_w.Value / 10
                 Lbl_mUNIT_3_WAARDE.Text = obj_munit3b.waarde & " g/kg"
                 Lbl_mUNIT_3_WAARDE.Left = munit3_pic.Left
                 Lbl_mUNIT_3_W_cop.Visible = False
-                munit3_pic.Width = 32
                 hsb_unit3_w.Dock = DockStyle.Bottom
                 hsb_unit3_w_cop.Visible = False
                 Lbl_mUNIT_3_WAARDE.Left = munit3_pic.Left
@@ -387,20 +387,20 @@ Partial Public Class Form4
 
             Case 4 'ventilator
                 obj_munit3b.status = "ventilator"
+                munit3_pic.Width = 32
                 munit3_pic.Left = 0.5 * munit3.Width - 0.5 * munit3_pic.Width
                 munit3_pic.Image = mventilator.Image
                 hsb_unit3_w.Enabled = True
                 hsb_unit3_w.Minimum = -200
                 hsb_unit3_w.Maximum = 200
                 hsb_unit3_w.SmallChange = 1
-                hsb_unit3_w.LargeChange = 10
+                hsb_unit3_w.LargeChange = 1
                 hsb_unit3_w.Value = 5
                 ' Range -200..200 gives -20.0..20.0 mB, with a default of 0.5 mB.
                 obj_munit3b.waarde = hsb_unit3_w.Value / 10
                 Lbl_mUNIT_3_WAARDE.Text = obj_munit3b.waarde & " mB"
                 Lbl_mUNIT_3_WAARDE.Left = munit3_pic.Left
                 Lbl_mUNIT_3_W_cop.Visible = False
-                munit3_pic.Width = 32
                 hsb_unit3_w.Dock = DockStyle.Bottom
                 hsb_unit3_w_cop.Visible = False
                 Lbl_mUNIT_3_WAARDE.Left = munit3_pic.Left
@@ -423,7 +423,7 @@ Partial Public Class Form4
                     .Enabled = True
                     .Visible = True
                     .SmallChange = 1
-                    .LargeChange = 10
+                    .LargeChange = 1
                     .Dock = DockStyle.None
                     .Width = 40
                     ' Range 50..300 gives a setpoint of 5.0..30.0 °C. This mode stores it in
@@ -437,13 +437,13 @@ Partial Public Class Form4
 
             Case 6 '"leeg"
                 obj_munit3b.status = "leeg"
+                munit3_pic.Width = 32
                 munit3_pic.Left = 0.5 * munit3.Width - 0.5 * munit3_pic.Width
                 munit3_pic.Image = mleeg.Image
                 obj_munit3b.waarde = 0
                 Lbl_mUNIT_3_WAARDE.Text = ""
                 Lbl_mUNIT_3_WAARDE.Left = munit3_pic.Left
                 Lbl_mUNIT_3_W_cop.Visible = False
-                munit3_pic.Width = 32
                 Lbl_mUNIT_3_WAARDE.Left = munit3_pic.Left
                 fra_unit3_kw.Visible = False
                 ' Range is widened before Value = 0 so the value stays valid. The disabled slider

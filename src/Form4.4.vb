@@ -19,7 +19,7 @@ Partial Public Class Form4
                     hsb_unit4_w.Minimum = -40
                     hsb_unit4_w.Maximum = 0
                     hsb_unit4_w.SmallChange = 1
-                    hsb_unit4_w.LargeChange = 10
+                    hsb_unit4_w.LargeChange = 1
                     ' Value is set after both bounds so it lies inside the new range; setting a
                     ' Value outside the current range throws.
                     hsb_unit4_w.Value = -10
@@ -49,7 +49,7 @@ Partial Public Class Form4
                     hsb_unit4_w.Minimum = 0
                     hsb_unit4_w.Maximum = 50
                     hsb_unit4_w.SmallChange = 1
-                    hsb_unit4_w.LargeChange = 10
+                    hsb_unit4_w.LargeChange = 1
                     hsb_unit4_w.Value = 20
 
                     .waarde = (hsb_unit4_w.Value / 10)
@@ -73,7 +73,7 @@ Partial Public Class Form4
                     hsb_unit4_w.Minimum = 0
                     hsb_unit4_w.Maximum = 50
                     hsb_unit4_w.SmallChange = 1
-                    hsb_unit4_w.LargeChange = 10
+                    hsb_unit4_w.LargeChange = 1
                     hsb_unit4_w.Value = 1
                     .waarde = (hsb_unit4_w.Value / 10)
                     Lbl_mUNIT_4_WAARDE.Text = .waarde & " g/kg"
@@ -96,7 +96,7 @@ Partial Public Class Form4
                     hsb_unit4_w.Minimum = -200
                     hsb_unit4_w.Maximum = 200
                     hsb_unit4_w.SmallChange = 1
-                    hsb_unit4_w.LargeChange = 10
+                    hsb_unit4_w.LargeChange = 1
                     hsb_unit4_w.Value = 5
 
                     .waarde = (hsb_unit4_w.Value / 10)
@@ -129,7 +129,7 @@ Partial Public Class Form4
                         .Enabled = True
                         .Visible = True
                         .SmallChange = 1
-                        .LargeChange = 10
+                        .LargeChange = 1
                         ' The slider is undocked so the 40-pixel width takes effect; the other
                         ' modes dock it to the bottom again.
                         .Dock = System.Windows.Forms.DockStyle.None
@@ -209,7 +209,7 @@ Partial Public Class Form4
                     hsb_unit5_w.Minimum = -40
                     hsb_unit5_w.Maximum = 0
                     hsb_unit5_w.SmallChange = 1
-                    hsb_unit5_w.LargeChange = 10
+                    hsb_unit5_w.LargeChange = 1
                     hsb_unit5_w.Value = -10
 
                     .waarde = (hsb_unit5_w.Value / 10)
@@ -233,7 +233,7 @@ Partial Public Class Form4
                     hsb_unit5_w.Minimum = 0
                     hsb_unit5_w.Maximum = 50
                     hsb_unit5_w.SmallChange = 1
-                    hsb_unit5_w.LargeChange = 10
+                    hsb_unit5_w.LargeChange = 1
                     hsb_unit5_w.Value = 20
 
                     .waarde = (hsb_unit5_w.Value / 10)
@@ -257,7 +257,7 @@ Partial Public Class Form4
                     hsb_unit5_w.Minimum = 0
                     hsb_unit5_w.Maximum = 50
                     hsb_unit5_w.SmallChange = 1
-                    hsb_unit5_w.LargeChange = 10
+                    hsb_unit5_w.LargeChange = 1
                     hsb_unit5_w.Value = 1
                     .waarde = (hsb_unit5_w.Value / 10)
                     Lbl_mUNIT_5_WAARDE.Text = .waarde & " g/kg"
@@ -280,7 +280,7 @@ Partial Public Class Form4
                     hsb_unit5_w.Minimum = -200
                     hsb_unit5_w.Maximum = 200
                     hsb_unit5_w.SmallChange = 1
-                    hsb_unit5_w.LargeChange = 10
+                    hsb_unit5_w.LargeChange = 1
                     hsb_unit5_w.Value = 5
 
                     .waarde = (hsb_unit5_w.Value / 10)
@@ -315,7 +315,7 @@ Partial Public Class Form4
                         .Enabled = True
                         .Visible = True
                         .SmallChange = 1
-                        .LargeChange = 10
+                        .LargeChange = 1
                         .Dock = System.Windows.Forms.DockStyle.None
                         .Width = 40
                         .Minimum = 50

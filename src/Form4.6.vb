@@ -109,11 +109,11 @@ Partial Public Class Form4
         fra_room.Top = fra_qm_toev.Top
         fra_room.Left = fra_qm_toev.Left + fra_qm_toev.Width + 10
 
-        fra_unit7a.Top = fra_wtw_a.Top
-        fra_unit7a.Left = fra_unit7b.Left + fra_unit7b.Width + 4
-
         fra_unit7b.Top = fra_wtw_a.Top
         fra_unit7b.Left = GroupBox5.Left + GroupBox5.Width + 4
+
+        fra_unit7a.Top = fra_wtw_a.Top
+        fra_unit7a.Left = fra_unit7b.Left + fra_unit7b.Width + 4
 
         fra_unit6b.Left = fra_unit2a.Left
         fra_unit6b.Top = fra_unit7b.Top
@@ -136,12 +136,11 @@ Partial Public Class Form4
         pbx_munit5_c.Left = munit5.Left
         pbx_munit5_c.Top = munit5.Top + munit5.Height
 
-        ' pbx_munit7a_c and pbx_munit7b_c get the same position under fra_wtw_a, so they overlap.
         pbx_munit7a_c.Left = fra_wtw_a.Left
         pbx_munit7a_c.Top = fra_wtw_a.Top + fra_wtw_a.Height
 
-        pbx_munit7b_c.Left = fra_wtw_a.Left
-        pbx_munit7b_c.Top = fra_wtw_a.Top + fra_wtw_a.Height
+        pbx_munit7b_c.Left = fra_unit7b.Left
+        pbx_munit7b_c.Top = fra_unit7b.Top + fra_unit7b.Height
 
 
         pbx_heatpump.Left = fra_unit2b.Left + 0.5 * fra_unit2b.Width - 0.5 * pbx_heatpump.Width
@@ -468,8 +467,10 @@ Partial Public Class Form4
         fra_unit5_kw.Top = munit5.Top - fra_unit5_kw.Height
         fra_unit5_kw.Left = munit5.Left
 
+        fra_unit8.Top = fra_wtw_a.Top
+        fra_unit8.Left = 4
+
         kleppen_2.Top = fra_wtw_a.Top + 0.5 * fra_wtw_a.Height - 0.5 * kleppen_2.Height
-        ' fra_unit8.Left is read before it is set to 4 further down.
         kleppen_2.Left = fra_unit8.Left + fra_unit8.Width + 15
 
         kleppen_3.Left = GroupBox3.Left - 30
@@ -481,9 +482,6 @@ Partial Public Class Form4
 
         lbl_klep_servo.Left = hsb_kleppen.Left
         lbl_klep_servo.Top = hsb_kleppen.Top - lbl_klep_servo.Height
-
-        fra_unit8.Top = fra_wtw_a.Top
-        fra_unit8.Left = 4
 
         GroupBox5.Top = fra_wtw_a.Top + 0.5 * fra_wtw_a.Height - 0.5 * GroupBox5.Height
         GroupBox5.Left = kleppen_2.Left + kleppen_2.Width + 5

@@ -305,15 +305,14 @@ Partial Public Class Form4
         fra_unit1a.Top = 110
         fra_unit1a.Left = 0.3 * munits.Width
 
+        fra_unit2a.Left = 0.15 * munits.Width
+
         fra_unit2b.Top = 110
-        ' Uses fra_unit2a.Left as it is at this point, before fra_unit2a is moved a few lines
-        ' further on.
         fra_unit2b.Left = fra_unit2a.Left
 
         ' The second row starts below fra_unit2b, its connector and its label, plus 10 px, so it
         ' never covers that label.
         fra_unit2a.Top = fra_unit2b.Top + fra_unit2b.Height + pbx_munit2b_c.Height + Lbl_UNIT2b_Con.Height + 10
-        fra_unit2a.Left = 0.15 * munits.Width
 
         fra_unit3.Top = fra_unit2a.Top
         fra_unit3.Left = 0.4 * munits.Width

@@ -67,6 +67,7 @@ Partial Public Class Form4
         unit_7b_cond = 0
         unit_8_cond = 0
         units_cond = 0
+        v_cond = 0
 
         'Changing Flag condens - knipperen condensatie vakjes
         If flag_cond Then
@@ -336,7 +337,7 @@ Partial Public Class Form4
             Lbl_UNIT8_Con.Visible = False
         End If
         'First: if condens <0 then zero
-        If pbx_munit1_c.Visible = True Or pbx_munit2b_c.Visible = True Or pbx_munit3_c.Visible = True Or pbx_munit4_c.Visible = True Or pbx_munit5_c.Visible = True Or pbx_munit7a_c.Visible = True Or pbx_munit8_c.Visible = True Then
+        If pbx_munit1_c.Visible = True Or pbx_munit2a_c.Visible = True Or pbx_munit2b_c.Visible = True Or pbx_munit3_c.Visible = True Or pbx_munit4_c.Visible = True Or pbx_munit5_c.Visible = True Or pbx_munit7a_c.Visible = True Or pbx_munit7b_c.Visible = True Or pbx_munit8_c.Visible = True Then
             If unit_1_cond < 0 Then unit_1_cond = 0
             If unit_2a_cond < 0 Then unit_2a_cond = 0
             If unit_2b_cond < 0 Then unit_2b_cond = 0
@@ -344,6 +345,7 @@ Partial Public Class Form4
             If unit_4_cond < 0 Then unit_4_cond = 0
             If unit_5_cond < 0 Then unit_5_cond = 0
             If unit_7a_cond < 0 Then unit_7a_cond = 0
+            If unit_7b_cond < 0 Then unit_7b_cond = 0
             If unit_8_cond < 0 Then unit_8_cond = 0
         End If
 
@@ -613,6 +615,7 @@ Partial Public Class Form4
 
                     If pbx_munit3_c.Visible = True Then
                         x1 = pbx_munit3_c.Left
+                        x2 = munits.Width - 8
                         y1 = pbx_munit3_c.Top + pbx_munit3_c.Height + 2
                         y2 = y1
                         teken_lijn_blauw(x1, y1, x2, y2)

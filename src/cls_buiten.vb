@@ -144,6 +144,7 @@ Public Class cls_buiten 'berekening voor buitenlucht
                 tn = temp
             End If
         End If
+        nbt = tn
 
         lnpd = Math.Log(gs * 10 * 0.02953 * rv) 'berekening van lnpd
         dp = (79.047 + 30.579 * lnpd + 1.8893 * lnpd ^ 2 - 32) / 1.8 'berekening van de dauwpunt

@@ -245,6 +245,7 @@ Public Class cls_unit
                     tn = temp
                 End If
         End Select
+        nbt = tn
 
         '************************************************************************
         lambda = log(ei_pd * 10 * 0.02953 * rv)

@@ -221,6 +221,7 @@ Public Class cls_varunit
                     tn = temp
                 End If
         End Select
+        nbt = tn
 
         '************************************************************************
         lambda = log(ei_pd * 10 * 0.02953 * rv)

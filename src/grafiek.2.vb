@@ -177,7 +177,7 @@ Partial Public Class grafiek
             '   het opvullen van de puntjes in de grafiek.
             curve1.Symbol.Fill = New Fill(Color.Black)
             curve2.Symbol.Fill = New Fill(Color.BlueViolet)
-            curve5.Symbol.Fill = New Fill(Color.Black)
+            curve5.Symbol.Fill = New Fill(Color.Brown)
             curve6.Symbol.Fill = New Fill(Color.CadetBlue)
             curve7.Symbol.Fill = New Fill(Color.Chocolate)
             curve8.Symbol.Fill = New Fill(Color.Coral)
@@ -187,13 +187,13 @@ Partial Public Class grafiek
             curve12.Symbol.Fill = New Fill(Color.DarkGray)
             curve13.Symbol.Fill = New Fill(Color.DarkMagenta)
             curve14.Symbol.Fill = New Fill(Color.DarkOrange)
-            curve15.Symbol.Fill = New Fill(Color.DarkRed)
-            curve16.Symbol.Fill = New Fill(Color.DarkViolet)
+            curve15.Symbol.Fill = New Fill(Color.DarkViolet)
+            curve16.Symbol.Fill = New Fill(Color.DarkRed)
             curve17.Symbol.Fill = New Fill(Color.ForestGreen)
-            curve18.Symbol.Fill = New Fill(Color.GreenYellow)
-            curve19.Symbol.Fill = New Fill(Color.IndianRed)
-            curve20.Symbol.Fill = New Fill(Color.LawnGreen)
-            curve21.Symbol.Fill = New Fill(Color.Magenta)
+            curve18.Symbol.Fill = New Fill(Color.Magenta)
+            curve19.Symbol.Fill = New Fill(Color.LawnGreen)
+            curve20.Symbol.Fill = New Fill(Color.IndianRed)
+            curve21.Symbol.Fill = New Fill(Color.GreenYellow)
 
             curve22.Symbol.Fill = New Fill(Color.Blue)
 

@@ -11,7 +11,7 @@ Partial Public Class grafiek
         ' This branch re-places point nieuw_punt_teller without advancing punt_teller, then sets
         ' flag_vul_nieuw_punt.
         If flag_maak_nieuw_punt = True Then
-            If findpane.FindNearestPoint(point, Curve, finddindex) = True Then
+            If findpane IsNot Nothing AndAlso findpane.FindNearestPoint(point, Curve, finddindex) = True Then
                 Lbl_status.Text = ""
                 temp_grafiek = Curve.Points(finddindex).Y
                 ' Curve labels must hold numeric text, because CDbl throws on any other label.
@@ -62,7 +62,7 @@ Partial Public Class grafiek
             herstel_lijnen()
 
         Else
-            If findpane.FindNearestPoint(point, Curve, finddindex) = True Then
+            If findpane IsNot Nothing AndAlso findpane.FindNearestPoint(point, Curve, finddindex) = True Then
                 Lbl_status.Text = ""
                 temp_grafiek = Curve.Points(finddindex).Y
                 rv_grafiek = CDbl(Curve.Label.Text)
@@ -97,7 +97,7 @@ Partial Public Class grafiek
         Dim finddindex As Integer
         Dim findpane As GraphPane
         findpane = sender.MasterPane.FindPane(point)
-        If findpane.FindNearestPoint(point, Curve, finddindex) = True Then
+        If findpane IsNot Nothing AndAlso findpane.FindNearestPoint(point, Curve, finddindex) = True Then
             Lbl_status.Text = CDbl(Curve.Label.Text).ToString & "% RV"
         End If
     End Function

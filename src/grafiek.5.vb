@@ -65,7 +65,9 @@ Partial Public Class grafiek
 
 
         'kaarttangent is 1.45
-        For i = 45 To 185 'loop 45 tot 185 kJ/kg
+        ' Slots 0 to 4 hold the labels of the -20 to 0 lines above, so the loop starts at 0 to
+        ' style and add them too.
+        For i = 0 To 185 'loop 0 tot 185
             ' Only multiples of 5 from 45 to 170 have a Case. Any other i adds no line here.
             Select Case i
                 Case 45

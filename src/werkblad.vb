@@ -438,8 +438,12 @@ Public Class werkblad
 
                     Catch ex As Exception
                         Throw ex
+                    Finally
+                        redel.Close()
                     End Try
 
+                Else
+                    Exit Sub
                 End If
             End With
 

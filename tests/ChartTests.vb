@@ -57,6 +57,15 @@ Public Class ChartTests
     End Sub
 
     <Fact>
+    Sub Dragging_off_the_chart_reads_no_curve()
+        WithChart(Sub(main, g, w)
+                      Dim move = GetType(Control).GetMethod("OnMouseMove", BindingFlags.Instance Or BindingFlags.NonPublic)
+                      move.Invoke(g.Zg1, New Object() {New MouseEventArgs(MouseButtons.Left, 0, g.Zg1.Width + 20, 10, 0)})
+                      Assert.Equal("", g.Lbl_status.Text)
+                  End Sub)
+    End Sub
+
+    <Fact>
     Sub Chart_options_redraw_the_chart_and_Clear_starts_the_points_again()
         WithChart(Sub(main, g, w)
                       Assert.Equal(20, g.Zg1.GraphPane.CurveList.Count)
@@ -134,6 +143,8 @@ Public Class ChartTests
         WithChart(Sub(main, g, w)
                       ClickCurve(g, "30", 40.0)
                       ClickCurve(g, "30", 50.0)
+                      Ui.Answer("Select a file to open", "Cancel")
+                      main.OpenToolStripMenuItem.PerformClick()
                       Ui.AnswerFile("Save As", "Save", file)
                       main.SaveToolStripMenuItem.PerformClick()
                   End Sub)
@@ -146,6 +157,7 @@ Public Class ChartTests
         WithChart(Sub(main, g, w)
                       Ui.AnswerFile("Select a file to open", "Open", file)
                       main.OpenToolStripMenuItem.PerformClick()
+                      IO.File.Open(file, IO.FileMode.Open, IO.FileAccess.ReadWrite, IO.FileShare.None).Close()
                       Ui.Pump(1)
                       Assert.Equal({"40", "50"}, {CStr(tabellen(1).Droge_bol), CStr(tabellen(2).Droge_bol)})
                       Assert.Contains("1", Labels(g))

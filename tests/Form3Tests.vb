@@ -37,8 +37,22 @@ Public Class Form3Tests
     End Sub
 
     <Fact>
-    Sub Water_humidifier_without_water_passes_the_outdoor_air_on()
+    Sub Sliders_reach_the_top_of_their_range()
         WithForm3(Sub(f)
+                      Ui.ScrollToEnd(f.hsb_b_rv)
+                      Assert.Equal("60 %RV", f.lbl_bUNIT_rv.Text)
+                      f.ComboBox3.SelectedIndex = 3
+                      Ui.ScrollToEnd(f.HScrollBar3)
+                      Assert.Equal("2 g/kg", f.Lbl_UNIT_3_WAARDE.Text)
+                  End Sub)
+    End Sub
+
+    <Fact>
+    Sub Water_humidifiers_start_from_the_incoming_air()
+        WithForm3(Sub(f)
+                      f.ComboBox2.SelectedIndex = 0
+                      f.ComboBox2.SelectedIndex = 3
+                      Assert.Equal("0 'C", Unit(f, 2)(0))
                       f.ComboBox1.SelectedIndex = 3
                       Ui.Scroll(f.HScrollBar1, 0)
                       Assert.Equal({"1 'C", "50 %RV", "2.02 g/kg", "6.04 kJ"}, Unit(f, 1))

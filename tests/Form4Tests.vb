@@ -56,9 +56,12 @@ Public Class Form4Tests
     Sub Heat_recovery_types_lay_out_draw_their_ducts_and_set_their_defaults()
         WithForm4(Sub(f)
                       Dim efficiency = {40, 50, 80, 90}
-                      For Each type In {1, 2, 3, 4, 5, 6, 7, 8, 0}
+                      For Each type In {1, 2, 3, 5, 4, 6, 7, 8, 0}
                           Ui.Scroll(f.hsb_kleppen, 30)
                           f.Cbo_wtw_k.SelectedIndex = type
+                          If type = 2 Then Assert.Equal(f.fra_unit7b.Right + 4, f.fra_unit7a.Left)
+                          If type = 5 Then Assert.Equal(f.fra_unit8.Right + 15, f.kleppen_2.Left)
+                          If type = 8 Then Assert.Equal(f.fra_unit2a.Left, f.fra_unit2b.Left)
                           Ui.Pump(0.3)
                           If type <= 5 Then Assert.True(Ui.CountColour(Ui.Capture(f.munits), Color.BlueViolet) > 50, "ducts of type " & type)
                           If type <= 3 Then
@@ -81,6 +84,8 @@ Public Class Form4Tests
                       Ui.Scroll(f.hsb_unit3_w, 20)
                       f.Cbo_unit4.SelectedIndex = 5
                       f.Cbo_unit4.SelectedIndex = 1
+                      Ui.ScrollToEnd(f.hsb_unit4_w)
+                      Assert.Equal("5 'C", f.Lbl_mUNIT_4_WAARDE.Text)
                       Ui.Scroll(f.hsb_unit4_w, 30)
                       Assert.Equal(f.munit4_pic.Left, f.Lbl_mUNIT_4_WAARDE.Left)
                       Ui.Tick(f.Timer1)
@@ -92,6 +97,23 @@ Public Class Form4Tests
                           Ui.Tick(f.Timer2)
                           Assert.Equal(type <> 8, f.pbx_munit3_c.Visible)
                       Next
+                  End Sub)
+    End Sub
+
+    <Fact>
+    Sub Wheel_condensate_leaves_the_total_with_its_marker()
+        WithForm4(Sub(f)
+                      f.Cbo_wtw_k.SelectedIndex = 2
+                      Ui.Tick(f.Timer1)
+                      f.obj_munit7b.rel_vocht = 1
+                      f.obj_munit6a.abs_vocht = f.obj_munit7b.abs_vocht + 2
+                      Ui.Tick(f.Timer2)
+                      Ui.Tick(f.Timer2)
+                      Assert.NotEqual("", f.Lbl_UNITs_Con.Text)
+                      f.obj_munit7b.rel_vocht = 0.5
+                      Ui.Tick(f.Timer2)
+                      Ui.Tick(f.Timer2)
+                      Assert.Equal("", f.Lbl_UNITs_Con.Text)
                   End Sub)
     End Sub
 

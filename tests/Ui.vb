@@ -104,6 +104,19 @@ Module Ui
         onScroll.Invoke(bar, New Object() {New ScrollEventArgs(ScrollEventType.EndScroll, value)})
     End Sub
 
+    ''' <summary>Clicks a scroll bar's right arrow, as a user does, until the bar moves no further.</summary>
+    Sub ScrollToEnd(bar As ScrollBar)
+        Dim press = GetType(Control).GetMethod("OnMouseDown", BindingFlags.Instance Or BindingFlags.NonPublic)
+        Dim release = GetType(Control).GetMethod("OnMouseUp", BindingFlags.Instance Or BindingFlags.NonPublic)
+        Dim arrow As New MouseEventArgs(MouseButtons.Left, 1, bar.Width - 3, bar.Height \ 2, 0)
+        Dim before As Integer
+        Do
+            before = bar.Value
+            press.Invoke(bar, New Object() {arrow})
+            release.Invoke(bar, New Object() {arrow})
+        Loop Until bar.Value = before
+    End Sub
+
     ''' <summary>Stops a form's timer and lets it tick once, now.</summary>
     Sub Tick(timer As System.Windows.Forms.Timer)
         timer.Stop()

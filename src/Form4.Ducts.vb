@@ -15,10 +15,10 @@ Partial Public Class Form4
 
     ''' <summary>
     ''' Damper control: hsb_kleppen is the recirculated percentage of the supply flow. The flow
-    ''' split and its labels come from hsb_flow_Scroll_1; the servo shows the outdoor share.
+    ''' split and its labels come from hsb_flow_Scroll; the servo shows the outdoor share.
     ''' </summary>
     Private Sub sturing_kleppen()
-        hsb_flow_Scroll_1(hsb_flow, Nothing)
+        hsb_flow_Scroll(hsb_flow, Nothing)
         lbl_klep_servo.Text = (100 - hsb_kleppen.Value) & "%"
     End Sub
 

@@ -13,7 +13,7 @@ Partial Public Class Form4
     ''' The slider counts supply flow in tenths of kg/s; hsb_kleppen is taken as percent
     ''' recirculated.
     ''' </summary>
-    Private Sub hsb_flow_Scroll_1(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles hsb_flow.Scroll
+    Private Sub hsb_flow_Scroll(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles hsb_flow.Scroll
         qm_toev = hsb_flow.Value / 10
         fra_qm_toev.Text = qm_toev & " kg /s"
 

@@ -212,7 +212,7 @@ Partial Class grafiek
                 End Select
             Next
 
-            Call ververs_linen_10() ' ververs lijnen op tegendruk
+            Call ververs_lijnen_10() ' ververs lijnen op tegendruk
             Call ververs_lijnen_20() ' ververs lijnen op tegendruk
 
             Zg1.Refresh()

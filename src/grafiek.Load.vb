@@ -7,7 +7,7 @@ Partial Public Class grafiek
     ''' This runs once at load. CreateGraph must come before SetSize and before the text and arrow
     ''' slots are filled, and the form's controls must already exist.
     ''' </summary>
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub grafiek_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' dit zijn alle standaard procedures die na het laden van het form in werking worden gezet
         CreateGraph(zg1)

@@ -5,19 +5,19 @@ Partial Public Class grafiek
 
     Private Function zg1_MouseDownEvent(ByVal sender As ZedGraphControl, ByVal e As MouseEventArgs) As Boolean Handles Zg1.MouseDownEvent
         Dim point As New PointPair(e.X, e.Y)
-        Dim finddindex As Integer
+        Dim findindex As Integer
         Dim findpane As GraphPane
         findpane = sender.MasterPane.FindPane(point)
         ' This branch re-places point nieuw_punt_teller without advancing punt_teller, then sets
         ' flag_vul_nieuw_punt.
         If flag_maak_nieuw_punt = True Then
-            If findpane IsNot Nothing AndAlso findpane.FindNearestPoint(point, Curve, finddindex) = True Then
+            If findpane IsNot Nothing AndAlso findpane.FindNearestPoint(point, Curve, findindex) = True Then
                 Lbl_status.Text = ""
-                temp_grafiek = Curve.Points(finddindex).Y
+                temp_grafiek = Curve.Points(findindex).Y
                 ' Curve labels must hold numeric text, because CDbl throws on any other label.
                 rv_grafiek = CDbl(Curve.Label.Text)
-                tabellen(nieuw_punt_teller).X_pos = Curve.Points(finddindex).X
-                tabellen(nieuw_punt_teller).Y_pos = Curve.Points(finddindex).Y
+                tabellen(nieuw_punt_teller).X_pos = Curve.Points(findindex).X
+                tabellen(nieuw_punt_teller).Y_pos = Curve.Points(findindex).Y
                 ' Odd numbers start a pair and get a label left of the point at 45 degrees. Even
                 ' numbers close the pair, get a label to the right and an arrow from the previous
                 ' point. Only numbers 1 to 30 are drawn.
@@ -62,14 +62,14 @@ Partial Public Class grafiek
             herstel_lijnen()
 
         Else
-            If findpane IsNot Nothing AndAlso findpane.FindNearestPoint(point, Curve, finddindex) = True Then
+            If findpane IsNot Nothing AndAlso findpane.FindNearestPoint(point, Curve, findindex) = True Then
                 Lbl_status.Text = ""
-                temp_grafiek = Curve.Points(finddindex).Y
+                temp_grafiek = Curve.Points(findindex).Y
                 rv_grafiek = CDbl(Curve.Label.Text)
                 ' The counter advances before the write, so the first click fills tabellen(1).
                 punt_teller = punt_teller + 1
-                tabellen(punt_teller).X_pos = Curve.Points(finddindex).X
-                tabellen(punt_teller).Y_pos = Curve.Points(finddindex).Y
+                tabellen(punt_teller).X_pos = Curve.Points(findindex).X
+                tabellen(punt_teller).Y_pos = Curve.Points(findindex).Y
                 Select Case punt_teller
                     Case 1, 3, 5, 7, 9, 11, 13, 15, 17, 19, 21, 23, 25, 27, 29
                         str_pt = CStr(punt_teller)
@@ -94,10 +94,10 @@ Partial Public Class grafiek
 
     Private Function Zg1_MouseMoveEvent(ByVal sender As ZedGraphControl, ByVal e As MouseEventArgs) As Boolean Handles Zg1.MouseMoveEvent
         Dim point As New PointPair(e.X, e.Y)
-        Dim finddindex As Integer
+        Dim findindex As Integer
         Dim findpane As GraphPane
         findpane = sender.MasterPane.FindPane(point)
-        If findpane IsNot Nothing AndAlso findpane.FindNearestPoint(point, Curve, finddindex) = True Then
+        If findpane IsNot Nothing AndAlso findpane.FindNearestPoint(point, Curve, findindex) = True Then
             Lbl_status.Text = CDbl(Curve.Label.Text).ToString & "% RV"
         End If
     End Function

@@ -12,10 +12,10 @@ Partial Public Class grafiek
 #End Region 'Global declarations
 
 #Region "Chk lijnen 10"
-    Private Sub line_10_CheckedChanged_1(sender As Object, e As System.EventArgs) Handles line_10.CheckedChanged
-        ververs_linen_10()
+    Private Sub line_10_CheckedChanged(sender As Object, e As System.EventArgs) Handles line_10.CheckedChanged
+        ververs_lijnen_10()
     End Sub
-    Sub ververs_linen_10()
+    Sub ververs_lijnen_10()
 
         ' The first call only arms startflag_lijnen_10 and draws nothing. Every later call
         ' rebuilds the whole graph.
@@ -85,7 +85,7 @@ Partial Public Class grafiek
 #End Region
 
 #Region "Chk lijnen 20"
-    Private Sub line_20_CheckedChanged_1(sender As Object, e As System.EventArgs) Handles line_20.CheckedChanged
+    Private Sub line_20_CheckedChanged(sender As Object, e As System.EventArgs) Handles line_20.CheckedChanged
         ' Same rule as for line_10: the first CheckedChanged only sets the flag, and later ones
         ' rebuild the graph.
         If startflag_lijnen_20 = True Then
@@ -95,7 +95,7 @@ Partial Public Class grafiek
     End Sub
     Sub ververs_lijnen_20()
 
-        ' Same rebuild order as in ververs_linen_10: new pane, size, emptied lists, curve data,
+        ' Same rebuild order as in ververs_lijnen_10: new pane, size, emptied lists, curve data,
         ' Clear, checked overlays, then points.
         Zg1.GraphPane = New GraphPane
 
@@ -152,7 +152,7 @@ Partial Public Class grafiek
 #End Region
 
 #Region "hsb_druk"
-    Private Sub hsb_druk_Scroll_1(sender As Object, e As System.Windows.Forms.ScrollEventArgs) Handles hsb_druk.Scroll
+    Private Sub hsb_druk_Scroll(sender As Object, e As System.Windows.Forms.ScrollEventArgs) Handles hsb_druk.Scroll
         hoogte = hsb_druk.Value
         ' The scroll value is the altitude in metres. Pressure falls 1 mBar for every 9.6 m below
         ' 1013 mBar and is rounded to whole mBar. For example, 960 m gives 1013 - 100 = 913 mBar.
@@ -197,7 +197,7 @@ Partial Public Class grafiek
 
     ''' <summary>
     ''' Called after lijn_dikte changes. It rebuilds the whole graph in the same order as
-    ''' ververs_linen_10 and keeps the process points through herstel_lijnen.
+    ''' ververs_lijnen_10 and keeps the process points through herstel_lijnen.
     ''' </summary>
     Public Sub lijnen_dikte()
 
@@ -543,7 +543,7 @@ Partial Public Class grafiek
 #End Region
 
 #Region "lijnen status"
-    Private Sub chk_Enthalpie_1_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles chk_Enthalpie.CheckedChanged
+    Private Sub chk_Enthalpie_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles chk_Enthalpie.CheckedChanged
         If chk_Enthalpie.Checked = True Then
             '********************************************************
             Zg1.Show()
@@ -578,7 +578,7 @@ Partial Public Class grafiek
         '***********************************************************
         herstel_lijnen()
     End Sub
-    Private Sub Chk_Soortelijke_massa_1_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles Chk_Soortelijke_massa.CheckedChanged
+    Private Sub Chk_Soortelijke_massa_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles Chk_Soortelijke_massa.CheckedChanged
         If Chk_Soortelijke_massa.Checked = True Then
             '********************************************************
             Zg1.Show()
@@ -605,7 +605,7 @@ Partial Public Class grafiek
         '********************************************************
         herstel_lijnen()
     End Sub
-    Private Sub chk_wet_bulb_1_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles chk_wet_bulb.CheckedChanged
+    Private Sub chk_wet_bulb_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles chk_wet_bulb.CheckedChanged
         If chk_wet_bulb.Checked = True Then
             '********************************************************
             Zg1.Show()
@@ -639,7 +639,7 @@ Partial Public Class grafiek
         herstel_lijnen()
     End Sub
 
-    Private Sub Chk_dampdruk_1_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles Chk_dampdruk.CheckedChanged
+    Private Sub Chk_dampdruk_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles Chk_dampdruk.CheckedChanged
         If Chk_dampdruk.Checked = True Then
             '*********************************************************
             Zg1.Show()

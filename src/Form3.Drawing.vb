@@ -119,7 +119,7 @@ Partial Public Class Form3
         Dim memoryGraphics As Graphics = Graphics.FromImage(memoryImage)
         Dim dc1 As IntPtr = myGraphics.GetHdc
         Dim dc2 As IntPtr = memoryGraphics.GetHdc
-        BitBlt(dc2, 0, 0, Me.ClientRectangle.Width, Me.ClientRectangle.Height, dc1, 0, 0, 13369376)
+        BitBlt(dc2, 0, 0, Me.ClientRectangle.Width, Me.ClientRectangle.Height, dc1, 0, 0, CopyPixelOperation.SourceCopy)
         ' GetHdc locks each Graphics until its handle is released, so both releases must follow
         ' the copy.
         myGraphics.ReleaseHdc(dc1)

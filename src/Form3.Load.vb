@@ -187,7 +187,7 @@ Partial Public Class Form3
                 obj_unit1.waarde = (HScrollBar1.Value / 10)
                 Lbl_UNIT_1_WAARDE.Text = (obj_unit1.waarde * 100) & " Pa"
                 ' Percent becomes a fraction here: 75 gives 0.75.
-                obj_varunit1.rend = (CDbl(hsb_varunit1.Value) / 100)
+                obj_varunit1.rend = (hsb_varunit1.Value / 100)
             Case 5 '-----------------------------------------
                 obj_unit1.status = "leeg"
                 hsb_varunit1.Visible = False

@@ -185,11 +185,11 @@ Partial Public Class Form4
         obj_munit4b.waarde = (hsb_unit4_w.Value / 10)
         Select Case Cbo_unit4.SelectedIndex
             Case 0, 1, 5
-                Lbl_mUNIT_4_WAARDE.Text = CStr(hsb_unit4_w.Value / 10) & " 'C"
+                Lbl_mUNIT_4_WAARDE.Text = hsb_unit4_w.Value / 10 & " 'C"
             Case 2, 3
-                Lbl_mUNIT_4_WAARDE.Text = CStr(hsb_unit4_w.Value / 10) & " g/kg"
+                Lbl_mUNIT_4_WAARDE.Text = hsb_unit4_w.Value / 10 & " g/kg"
             Case 4
-                Lbl_mUNIT_4_WAARDE.Text = CStr(hsb_unit4_w.Value / 10) & " mB"
+                Lbl_mUNIT_4_WAARDE.Text = hsb_unit4_w.Value / 10 & " mB"
         End Select
 
     End Sub
@@ -363,11 +363,11 @@ Partial Public Class Form4
 
         Select Case Cbo_unit5.SelectedIndex
             Case 0, 1, 5
-                Lbl_mUNIT_5_WAARDE.Text = CStr(hsb_unit5_w.Value / 10) & " 'C"
+                Lbl_mUNIT_5_WAARDE.Text = hsb_unit5_w.Value / 10 & " 'C"
             Case 2, 3
-                Lbl_mUNIT_5_WAARDE.Text = CStr(hsb_unit5_w.Value / 10) & " g/kg"
+                Lbl_mUNIT_5_WAARDE.Text = hsb_unit5_w.Value / 10 & " g/kg"
             Case 4
-                Lbl_mUNIT_5_WAARDE.Text = CStr(hsb_unit5_w.Value / 10) & " mB"
+                Lbl_mUNIT_5_WAARDE.Text = hsb_unit5_w.Value / 10 & " mB"
         End Select
     End Sub
 

@@ -188,8 +188,7 @@ Partial Class grafiek
                     Case 1, 3, 5, 7, 9, 11, 13, 15, 17, 19, 21, 23, 25, 27, 29
 
 
-                        str_pt = punt.ToString()
-                        tekst(punt) = New TextObj(str_pt, tabellen(punt).X_pos - offset_x, tabellen(punt).Y_pos)
+                        tekst(punt) = New TextObj(punt.ToString(), tabellen(punt).X_pos - offset_x, tabellen(punt).Y_pos)
                         tekst(punt).FontSpec.Angle = 45
                         tekst(punt).FontSpec.IsBold = True
                         Zg1.GraphPane.GraphObjList.Add(tekst(punt))
@@ -197,8 +196,7 @@ Partial Class grafiek
                     ' Even points end a pair: the number sits offset_x to the right, turned -45
                     ' degrees.
                     Case 2, 4, 6, 8, 10, 12, 14, 16, 18, 20, 22, 24, 26, 28, 30
-                        str_pt = punt.ToString()
-                        tekst(punt) = New TextObj(str_pt, tabellen(punt).X_pos + offset_x, tabellen(punt).Y_pos)
+                        tekst(punt) = New TextObj(punt.ToString(), tabellen(punt).X_pos + offset_x, tabellen(punt).Y_pos)
                         tekst(punt).FontSpec.Angle = -45
                         tekst(punt).FontSpec.IsBold = True
 

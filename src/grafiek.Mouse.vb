@@ -23,14 +23,12 @@ Partial Public Class grafiek
                 ' point. Only numbers 1 to 30 are drawn.
                 Select Case nieuw_punt_teller
                     Case 1, 3, 5, 7, 9, 11, 13, 15, 17, 19, 21, 23, 25, 27, 29
-                        str_pt = CStr(nieuw_punt_teller)
-                        tekst(nieuw_punt_teller) = New TextObj(str_pt, CDbl(tabellen(nieuw_punt_teller).X_pos) - offset_x, CDbl(tabellen(nieuw_punt_teller).Y_pos))
+                        tekst(nieuw_punt_teller) = New TextObj(CStr(nieuw_punt_teller), CDbl(tabellen(nieuw_punt_teller).X_pos) - offset_x, CDbl(tabellen(nieuw_punt_teller).Y_pos))
                         tekst(nieuw_punt_teller).FontSpec.Angle = 45
                         tekst(nieuw_punt_teller).FontSpec.IsBold = True
                         Zg1.GraphPane.GraphObjList.Add(tekst(nieuw_punt_teller))
                     Case 2, 4, 6, 8, 10, 12, 14, 16, 18, 20, 22, 24, 26, 28, 30
-                        str_pt = CStr(nieuw_punt_teller)
-                        tekst(nieuw_punt_teller) = New TextObj(str_pt, CDbl(tabellen(nieuw_punt_teller).X_pos) + offset_x, CDbl(tabellen(nieuw_punt_teller).Y_pos))
+                        tekst(nieuw_punt_teller) = New TextObj(CStr(nieuw_punt_teller), CDbl(tabellen(nieuw_punt_teller).X_pos) + offset_x, CDbl(tabellen(nieuw_punt_teller).Y_pos))
                         tekst(nieuw_punt_teller).FontSpec.Angle = -45
                         tekst(nieuw_punt_teller).FontSpec.IsBold = True
                         Zg1.GraphPane.GraphObjList.Add(tekst(nieuw_punt_teller))
@@ -72,14 +70,12 @@ Partial Public Class grafiek
                 tabellen(punt_teller).Y_pos = Curve.Points(findindex).Y
                 Select Case punt_teller
                     Case 1, 3, 5, 7, 9, 11, 13, 15, 17, 19, 21, 23, 25, 27, 29
-                        str_pt = CStr(punt_teller)
-                        tekst(punt_teller) = New TextObj(str_pt, CDbl(tabellen(punt_teller).X_pos) - offset_x, CDbl(tabellen(punt_teller).Y_pos))
+                        tekst(punt_teller) = New TextObj(CStr(punt_teller), CDbl(tabellen(punt_teller).X_pos) - offset_x, CDbl(tabellen(punt_teller).Y_pos))
                         tekst(punt_teller).FontSpec.Angle = 45
                         tekst(punt_teller).FontSpec.IsBold = True
                         Zg1.GraphPane.GraphObjList.Add(tekst(punt_teller))
                     Case 2, 4, 6, 8, 10, 12, 14, 16, 18, 20, 22, 24, 26, 28, 30
-                        str_pt = CStr(punt_teller)
-                        tekst(punt_teller) = New TextObj(str_pt, CDbl(tabellen(punt_teller).X_pos) + offset_x, CDbl(tabellen(punt_teller).Y_pos))
+                        tekst(punt_teller) = New TextObj(CStr(punt_teller), CDbl(tabellen(punt_teller).X_pos) + offset_x, CDbl(tabellen(punt_teller).Y_pos))
                         tekst(punt_teller).FontSpec.Angle = -45
                         tekst(punt_teller).FontSpec.IsBold = True
                         Zg1.GraphPane.GraphObjList.Add(tekst(punt_teller))

@@ -357,14 +357,12 @@ Partial Public Class grafiek
                 ' get one tilted -45 degrees and moved right, so the two ends of a pair do not
                 ' overlap.
                 Case 1, 3, 5, 7, 9, 11, 13, 15, 17, 19, 21, 23, 25, 27, 29
-                    str_pt = ix.ToString()
-                    tekst(ix) = New ZedGraph.TextObj(str_pt, CDbl(tabellen(ix).X_pos) - offset_x, CDbl(tabellen(ix).Y_pos))
+                    tekst(ix) = New ZedGraph.TextObj(ix.ToString(), CDbl(tabellen(ix).X_pos) - offset_x, CDbl(tabellen(ix).Y_pos))
                     tekst(ix).FontSpec.Angle = 45.0
                     tekst(ix).FontSpec.IsBold = True
                     Zg1.GraphPane.GraphObjList.Add(tekst(ix))
                 Case 2, 4, 6, 8, 10, 12, 14, 16, 18, 20, 22, 24, 26, 28, 30
-                    str_pt = ix.ToString()
-                    tekst(ix) = New ZedGraph.TextObj(str_pt, CDbl(tabellen(ix).X_pos) + offset_x, CDbl(tabellen(ix).Y_pos))
+                    tekst(ix) = New ZedGraph.TextObj(ix.ToString(), CDbl(tabellen(ix).X_pos) + offset_x, CDbl(tabellen(ix).Y_pos))
                     tekst(ix).FontSpec.Angle = -45.0
                     tekst(ix).FontSpec.IsBold = True
                     Zg1.GraphPane.GraphObjList.Add(tekst(ix))
@@ -405,16 +403,14 @@ Partial Public Class grafiek
                 Select Case ix
 
                     Case 1, 3, 5, 7, 9, 11, 13, 15, 17, 19, 21, 23, 25, 27, 29
-                        str_pt = CStr(ix)
                         ' Here the position comes from Abs_vocht on the x axis and Droge_bol on
                         ' the y axis, while herstel_lijnen uses X_pos and Y_pos.
-                        tekst(ix) = New ZedGraph.TextObj(str_pt, CDbl(tabellen(ix).Abs_vocht) - offset_x, CDbl(tabellen(ix).Droge_bol))
+                        tekst(ix) = New ZedGraph.TextObj(CStr(ix), CDbl(tabellen(ix).Abs_vocht) - offset_x, CDbl(tabellen(ix).Droge_bol))
                         tekst(ix).FontSpec.Angle = 45.0
                         tekst(ix).FontSpec.IsBold = True
                         Zg1.GraphPane.GraphObjList.Add(tekst(ix))
                     Case 2, 4, 6, 8, 10, 12, 14, 16, 18, 20, 22, 24, 26, 28, 30
-                        str_pt = CStr(ix)
-                        tekst(ix) = New ZedGraph.TextObj(str_pt, CDbl(tabellen(ix).Abs_vocht) + offset_x, CDbl(tabellen(ix).Droge_bol))
+                        tekst(ix) = New ZedGraph.TextObj(CStr(ix), CDbl(tabellen(ix).Abs_vocht) + offset_x, CDbl(tabellen(ix).Droge_bol))
                         tekst(ix).FontSpec.Angle = -45.0
                         tekst(ix).FontSpec.IsBold = True
                         Zg1.GraphPane.GraphObjList.Add(tekst(ix))

@@ -81,7 +81,6 @@ Partial Public Class grafiek
 
     Dim m As Double = 0 ' rotatie hoek t.b.v. warden van templijnen in disagram
     Dim x As Integer = 0 ' tekst int waarde t.b.v. warden van templijnen in disagram
-    Dim str_pt As String = ""  ' tekst t.b.v. warden van templijnen in disagram
 
     'grafiek keuze default
     ' keuze uit + of - 5 temperatuur of + of - 10 temperatuur

@@ -1,10 +1,5 @@
 Option Strict Off
 Option Explicit On
-Imports System.Resources
-Imports System.IO.Ports
-Imports System.Drawing
-Imports System.Windows.Forms
-Imports ZedGraph
 Imports System.Drawing.Drawing2D
 Partial Public Class Form3
 	Inherits System.Windows.Forms.Form

@@ -1,6 +1,3 @@
-Imports System.Drawing.Drawing2D
-Imports System.Drawing.Printing
-Imports System.Math
 Partial Public Class Form3
     Inherits System.Windows.Forms.Form
 

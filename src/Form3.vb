@@ -1,4 +1,3 @@
-Imports System.Drawing.Imaging
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class Form3
     Inherits System.Windows.Forms.Form

@@ -1,8 +1,3 @@
-Imports System.Windows
-Imports System
-Imports System.Drawing.Printing
-Imports System.Drawing
-Imports ZedGraph
 Imports System.Math
 
 Partial Public Class Form4

@@ -1,6 +1,3 @@
-Imports System.Math
-Imports System.Drawing
-Imports System.Drawing.Drawing2D
 
 
 Partial Public Class Form4

@@ -1,4 +1,3 @@
-Imports ZedGraph
 Partial Public Class Form4
     Inherits System.Windows.Forms.Form
 

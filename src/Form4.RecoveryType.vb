@@ -1,9 +1,3 @@
-Imports System
-
-Imports System.Drawing
-Imports System.Windows.Forms
-Imports ZedGraph
-Imports System.Timers.Timer
 Partial Public Class Form4
     Inherits System.Windows.Forms.Form
 

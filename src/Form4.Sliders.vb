@@ -1,10 +1,5 @@
 Option Explicit On
 
-Imports System.Drawing.Image
-Imports System.Windows.Forms.Form
-Imports System.Drawing.Printing
-
-
 Partial Public Class Form4
     Inherits System.Windows.Forms.Form
 

@@ -1,4 +1,3 @@
-Imports System.Math
 Module Module1
 
   Public hoogte As Double ' in meter

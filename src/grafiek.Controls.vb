@@ -1,9 +1,5 @@
 Imports ZedGraph
 Imports System.Math
-Imports System.Drawing
-Imports System.IO
-Imports System.Drawing.Drawing2D
-Imports System.Windows.Forms
 
 Partial Class grafiek
     Inherits System.Windows.Forms.Form

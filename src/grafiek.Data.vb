@@ -1,4 +1,3 @@
-Imports ZedGraph
 
 Partial Public Class grafiek
     Inherits System.Windows.Forms.Form

@@ -1,7 +1,3 @@
-Imports psychrometric_Pro.Module1
-Imports System.IO
-Imports Microsoft.VisualBasic.FileIO
-
 Public Class werkblad
     Inherits System.Windows.Forms.Form
     Private m_CurrencyManager As CurrencyManager

@@ -1,7 +1,7 @@
 Imports System.Reflection
 Imports ZedGraph
 
-''' <summary>Jobs 2 to 7 and 13: the Mollier chart and the worksheet in the main window.</summary>
+''' <summary>The Mollier chart and the worksheet in the main window.</summary>
 Public Class ChartTests
 
     ''' <summary>A fresh start of the main window, with its chart and worksheet.</summary>

@@ -1,4 +1,4 @@
-''' <summary>Jobs 8 and 11: the air-units window (Form3) as File > Air_Units opens it.</summary>
+''' <summary>The air-units window (Form3) as File > Air_Units opens it.</summary>
 Public Class Form3Tests
 
     Private Shared Sub WithForm3(body As Action(Of Form3))

@@ -1,4 +1,4 @@
-''' <summary>Jobs 9 to 11: the mixed-air units window (Form4) as File > Mixair_units opens it.</summary>
+''' <summary>The mixed-air units window (Form4) as File > Mixair_units opens it.</summary>
 Public Class Form4Tests
 
     Private Shared Sub WithForm4(body As Action(Of Form4))

@@ -1,4 +1,4 @@
-''' <summary>Job 1 (start), job 12 (help) and the main window's menu.</summary>
+''' <summary>The start screen, the help texts and the main window's menu.</summary>
 Public Class MainWindowTests
 
     <Fact>

@@ -1,4 +1,4 @@
-Imports System.math
+Imports System.Math
 
 
 ''' <summary>
